@@ -25,6 +25,24 @@ Public Class Form1Tests
         Form1 = Nothing
     End Sub
 
+    ' Runs a step whose dialogs are modal: each is closed as it shows, and its title and text kept.
+    Private Function Dialogs(stepToRun As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If f Is Form1 Then Continue For
+                                       seen.Add(f.Text & ": " & If(TypeOf f Is success, DirectCast(f, success).codetext.Text,
+                                           f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                       f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            stepToRun()
+        End Using
+        Return seen
+    End Function
+
     <Fact>
     Public Sub StartShowsForm1WithTheDefaultName()
         Dim seen As String = Nothing
@@ -50,5 +68,32 @@ Public Class Form1Tests
         Form1.noradio.Checked = True
         Assert.False(Form1.customtext.Enabled)
         Assert.Equal("adminfile", Form1.customtext.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BuildWritesTheResourceAndShowsTheLineToAdd()
+        Form1.Show()
+        Dim seen = Dialogs(AddressOf Form1.Button2.PerformClick)
+        Dim manifest = File.ReadAllBytes("adminfile.manifest")
+        Assert.Equal(RunAsAdmin___Delphi.My.Resources.manifest, manifest)
+        Assert.Contains("level=""requireAdministrator""", Text.Encoding.ASCII.GetString(manifest))
+        Assert.Equal("1 24 adminfile.manifest", File.ReadAllText("adminfile.rc").Trim())
+        Assert.Contains(Text.Encoding.ASCII.GetString(manifest), Text.Encoding.ASCII.GetString(File.ReadAllBytes("adminfile.RES")))
+        Assert.Equal({"Success: {$R 'adminfile.RES' 'adminfile.RC'}"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub BuildReportsAnErrorWhenNoResIsMade()
+        Form1.Show()
+        Form1.yesradio.Checked = True
+        Form1.customtext.Text = "my project"
+        Assert.Equal({"Something Went Wrong: Error Occur"}, Dialogs(AddressOf Form1.Button2.PerformClick))
+        Assert.False(File.Exists("my project.RES"))
+    End Sub
+
+    <Fact>
+    Public Sub AboutNamesTheProgramAndItsAuthor()
+        Form1.Show()
+        Assert.Equal({"About: RunAsAdmin - Delphi" & vbNewLine & "Developed By Beltelio Torbefen"}, Dialogs(AddressOf Form1.Button3.PerformClick))
     End Sub
 End Class

@@ -49,7 +49,7 @@ Namespace My.Resources
         '''</summary>
         Friend ReadOnly Property manifest() As Byte()
             Get
-                Dim obj As Object = ResourceManager.GetObject("c", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("manifest", resourceCulture)
                 Return CType(obj, Byte())
             End Get
         End Property

@@ -1,5 +1,3 @@
-Imports RunAsAdmin___Delphi
-
 ' Drives the program's own Form1 (My.Forms' default instance, as My.Application starts it) in a
 ' scratch folder that stands for a Delphi project folder, with the repo's stubs/ on PATH.
 Public Class Form1Tests

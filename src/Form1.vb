@@ -28,7 +28,7 @@ Public Class Form1
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Errors are skipped, so a failed write or a missing brcc32 shows up only as the .RES
-        ' check below failing.
+        ' check below failing: a .RES from an earlier build is deleted before brcc32 runs.
         On Error Resume Next
         yesradio.Enabled = False
         noradio.Enabled = False
@@ -39,7 +39,7 @@ Public Class Form1
         Dim b = New IO.StreamWriter(frm, False)
         ' Resource ID 1 of type 24 (RT_MANIFEST) embeds the file as the program's application
         ' manifest.
-        b.WriteLine("1 24 " & customtext.Text & ".manifest")
+        b.WriteLine("1 24 """ & customtext.Text & ".manifest""")
         b.Close()
         Dim xx As String = customtext.Text
 
@@ -48,7 +48,8 @@ Public Class Form1
         lblcopy.Text = yy
 
         ' brcc32 must be found on the PATH, and all names are relative to the current directory.
-        Dim startInfo As New ProcessStartInfo("brcc32", xx & ".RC -fo" & xx & ".RES")
+        File.Delete(xx & ".RES")
+        Dim startInfo As New ProcessStartInfo("brcc32", """" & xx & ".RC"" -fo""" & xx & ".RES""")
         startInfo.WindowStyle = ProcessWindowStyle.Minimized
         Dim compiler As Process = Process.Start(startInfo)
         compiler.WaitForExit()

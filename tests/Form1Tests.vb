@@ -3,11 +3,13 @@
 Public Class Form1Tests
     Implements IDisposable
 
+    Private ReadOnly searchPath As String = Environment.GetEnvironmentVariable("PATH")
+
     Public Sub New()
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()))
         Directory.SetCurrentDirectory(folder.FullName)
         Dim stubs = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
-        Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & searchPath)
     End Sub
 
     Private Property Form1 As Form1
@@ -21,6 +23,7 @@ Public Class Form1Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Form1 = Nothing
+        Environment.SetEnvironmentVariable("PATH", searchPath)
     End Sub
 
     ' Runs a step whose dialogs are modal: each is closed as it shows, and its title and text kept.
@@ -75,18 +78,19 @@ Public Class Form1Tests
         Dim manifest = File.ReadAllBytes("adminfile.manifest")
         Assert.Equal(RunAsAdmin___Delphi.My.Resources.manifest, manifest)
         Assert.Contains("level=""requireAdministrator""", Text.Encoding.ASCII.GetString(manifest))
-        Assert.Equal("1 24 adminfile.manifest", File.ReadAllText("adminfile.rc").Trim())
+        Assert.Equal("1 24 ""adminfile.manifest""", File.ReadAllText("adminfile.rc").Trim())
         Assert.Contains(Text.Encoding.ASCII.GetString(manifest), Text.Encoding.ASCII.GetString(File.ReadAllBytes("adminfile.RES")))
         Assert.Equal({"Success: {$R 'adminfile.RES' 'adminfile.RC'}"}, seen)
     End Sub
 
     <Fact>
     Public Sub BuildReportsAnErrorWhenNoResIsMade()
+        ' brcc32 is not on the PATH, and a .RES is left from an earlier build.
+        Environment.SetEnvironmentVariable("PATH", searchPath)
+        File.WriteAllText("adminfile.RES", "")
         Form1.Show()
-        Form1.yesradio.Checked = True
-        Form1.customtext.Text = "my project"
         Assert.Equal({"Something Went Wrong: Error Occur"}, Dialogs(AddressOf Form1.Button2.PerformClick))
-        Assert.False(File.Exists("my project.RES"))
+        Assert.False(File.Exists("adminfile.RES"))
     End Sub
 
     <Fact>

@@ -36,7 +36,7 @@ Public Class Form1
         File.Delete(manifest)
         File.WriteAllBytes(manifest, My.Resources.manifest)
         Dim frm As String = customtext.Text & ".rc"
-        Dim b = New IO.StreamWriter(frm, False)
+        Dim b As New StreamWriter(frm, False)
         ' Resource ID 1 of type 24 (RT_MANIFEST) embeds the file as the program's application
         ' manifest.
         b.WriteLine("1 24 """ & customtext.Text & ".manifest""")
@@ -44,8 +44,7 @@ Public Class Form1
         Dim xx As String = customtext.Text
 
         ' For "adminfile" this gives {$R 'adminfile.RES' 'adminfile.RC'}.
-        Dim yy As String = "{$R '" & xx & ".RES' '" & xx & ".RC'}"
-        lblcopy.Text = yy
+        lblcopy.Text = "{$R '" & xx & ".RES' '" & xx & ".RC'}"
 
         ' brcc32 must be found on the PATH, and all names are relative to the current directory.
         File.Delete(xx & ".RES")
@@ -64,7 +63,6 @@ Public Class Form1
     End Sub
     Private Sub successshow()
         Dim dk As New success
-        dk = New success
         dk.ShowDialog()
 
     End Sub

@@ -35,24 +35,24 @@ Public Class Form1
         Dim manifest As String = customtext.Text & ".manifest"
         File.Delete(manifest)
         File.WriteAllBytes(manifest, My.Resources.manifest)
-        Dim frm As String = customtext.Text & ".rc"
-        Dim b As New StreamWriter(frm, False)
+        Dim rcFile As String = customtext.Text & ".rc"
+        Dim writer As New StreamWriter(rcFile, False)
         ' Resource ID 1 of type 24 (RT_MANIFEST) embeds the file as the program's application
         ' manifest.
-        b.WriteLine("1 24 """ & customtext.Text & ".manifest""")
-        b.Close()
-        Dim xx As String = customtext.Text
+        writer.WriteLine("1 24 """ & customtext.Text & ".manifest""")
+        writer.Close()
+        Dim baseName As String = customtext.Text
 
         ' For "adminfile" this gives {$R 'adminfile.RES' 'adminfile.RC'}.
-        lblcopy.Text = "{$R '" & xx & ".RES' '" & xx & ".RC'}"
+        lblcopy.Text = "{$R '" & baseName & ".RES' '" & baseName & ".RC'}"
 
         ' brcc32 must be found on the PATH, and all names are relative to the current directory.
-        File.Delete(xx & ".RES")
-        Dim startInfo As New ProcessStartInfo("brcc32", """" & xx & ".RC"" -fo""" & xx & ".RES""")
+        File.Delete(baseName & ".RES")
+        Dim startInfo As New ProcessStartInfo("brcc32", """" & baseName & ".RC"" -fo""" & baseName & ".RES""")
         startInfo.WindowStyle = ProcessWindowStyle.Minimized
         Dim compiler As Process = Process.Start(startInfo)
         compiler.WaitForExit()
-        If (File.Exists(xx & ".RES")) Then
+        If (File.Exists(baseName & ".RES")) Then
             successshow()
 
         Else
@@ -62,8 +62,8 @@ Public Class Form1
 
     End Sub
     Private Sub successshow()
-        Dim dk As New success
-        dk.ShowDialog()
+        Dim successDialog As New success
+        successDialog.ShowDialog()
 
     End Sub
 
